@@ -331,10 +331,12 @@ Public Class calculator
     End Sub
 
     ''' <summary>
-    ''' Any character key toggles the box, not only the space bar.
+    ''' Any other character key toggles the box too; the space bar is left to the box itself, which
+    ''' toggles it when the key is released.
     ''' </summary>
     Private Sub CheckBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox1.KeyPress
 
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox1.Checked = True Then
             CheckBox1.Checked = False
         Else
@@ -348,6 +350,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox2.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox2.Checked = True Then
             CheckBox2.Checked = False
         Else
@@ -361,6 +364,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox3.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox3.Checked = True Then
             CheckBox3.Checked = False
         Else
@@ -373,6 +377,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox5.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox5.Checked = True Then
             CheckBox5.Checked = False
         Else
@@ -385,6 +390,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox6.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox6.Checked = True Then
             CheckBox6.Checked = False
         Else
@@ -398,6 +404,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox8.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox8.Checked = True Then
             CheckBox8.Checked = False
         Else
@@ -428,6 +435,7 @@ Public Class calculator
     ''' applies.
     ''' </summary>
     Private Sub CheckBox9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox9.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox9.Checked = True Then
             CheckBox9.Checked = False
             CheckBox10.Enabled = True
@@ -458,6 +466,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox10.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox10.Checked = True Then
             CheckBox10.Checked = False
             CheckBox9.Enabled = True
@@ -474,6 +483,7 @@ Public Class calculator
     End Sub
 
     Private Sub CheckBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CheckBox11.KeyPress
+        If e.KeyChar = " "c Then Exit Sub
         If CheckBox11.Checked = True Then
             CheckBox11.Checked = False
         Else

@@ -23,4 +23,13 @@ Module Formular
     Sub Ausloesen(ctl As Control, ereignis As String, e As EventArgs)
         ctl.GetType().GetMethod("On" & ereignis, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ctl, {e})
     End Sub
+
+    ''' <summary>
+    ''' Presses and releases the space bar on a control as the keyboard does: KeyDown, KeyPress, KeyUp.
+    ''' </summary>
+    Sub Leertaste(ctl As Control)
+        Ausloesen(ctl, "KeyDown", New KeyEventArgs(Keys.Space))
+        Ausloesen(ctl, "KeyPress", New KeyPressEventArgs(" "c))
+        Ausloesen(ctl, "KeyUp", New KeyEventArgs(Keys.Space))
+    End Sub
 End Module

@@ -94,6 +94,9 @@ Public Class FormularTests
         Ausloesen(f.CheckBox9, "KeyPress", New KeyPressEventArgs("x"c))
         Assert.False(f.CheckBox9.Checked)
         Assert.True(f.CheckBox10.Enabled)
+        Leertaste(f.CheckBox9)
+        Assert.True(f.CheckBox9.Checked)
+        Assert.False(f.CheckBox10.Enabled)
     End Sub
 
     <Fact>
@@ -104,6 +107,8 @@ Public Class FormularTests
             Assert.True(box.Checked, box.Name)
             Ausloesen(box, "KeyPress", New KeyPressEventArgs("7"c))
             Assert.False(box.Checked, box.Name)
+            Leertaste(box)
+            Assert.True(box.Checked, box.Name)
         Next
     End Sub
 
